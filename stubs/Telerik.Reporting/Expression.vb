@@ -27,15 +27,18 @@ Namespace Processing
         Public Shared Function EvaluateValue(ByVal value As Object, ByVal report As Telerik.Reporting.Report, ByVal rows As List(Of Object)) As Object
             Dim text = TryCast(value, String)
             If text Is Nothing Then Return value
-            If text.StartsWith("=") Then Return Evaluate(text.Substring(1), report, rows)
+            If text.StartsWith("=") Then Return Evaluate(text, report, rows)
             Return Regex.Replace(text, "\{([^{}]*)\}", Function(m) Convert.ToString(Evaluate(m.Groups(1).Value, report, rows)))
         End Function
 
+        ''' <summary>
+        ''' The value of an expression, with or without its leading "=", over the rows in scope.
+        ''' </summary>
         Public Shared Function Evaluate(ByVal text As String, ByVal report As Telerik.Reporting.Report, ByVal rows As List(Of Object)) As Object
             Dim expression As New Expression(text.TrimStart("="c), report, rows)
             Dim result = expression.ParseSum()
             expression.SkipSpaces()
-            If expression._position < text.TrimStart("="c).Length Then Throw New FormatException("Unexpected text in expression: " & text)
+            If expression._position < expression._text.Length Then Throw New FormatException("Unexpected text in expression: " & text)
             Return result
         End Function
 
