@@ -141,7 +141,7 @@ Partial Class AccountsByProduct
         Me.txtCompanyName.Name = "txtCompanyName"
         Me.txtCompanyName.Size = New Telerik.Reporting.Drawing.SizeU(New Telerik.Reporting.Drawing.Unit(3.199842929840088R, Telerik.Reporting.Drawing.UnitType.Inch), New Telerik.Reporting.Drawing.Unit(0.20000000298023224R, Telerik.Reporting.Drawing.UnitType.Inch))
         Me.txtCompanyName.StyleName = "Data"
-        Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.displayTextGroup, Me.labelsGroup})
+        Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.labelsGroup, Me.displayTextGroup})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.labelsGroupHeader, Me.labelsGroupFooter, Me.displayTextGroupHeader, Me.displayTextGroupFooter, Me.pageHeader, Me.pageFooter, Me.reportHeader, Me.detail})
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins.Bottom = New Telerik.Reporting.Drawing.Unit(0.5R, Telerik.Reporting.Drawing.UnitType.Inch)

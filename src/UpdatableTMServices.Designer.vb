@@ -54,7 +54,7 @@ Partial Class UpdatableTMServices
         Me.labelsGroupFooter.Height = New Telerik.Reporting.Drawing.Unit(0.293750137090683R, Telerik.Reporting.Drawing.UnitType.Inch)
         Me.labelsGroupFooter.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Shape1, Me.TextBox5, Me.TextBox6})
         Me.labelsGroupFooter.Name = "labelsGroupFooter"
-        Me.labelsGroupFooter.Style.Visible = True
+        Me.labelsGroupFooter.Style.Visible = False
         '
         'Shape1
         '

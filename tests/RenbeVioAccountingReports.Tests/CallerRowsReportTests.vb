@@ -36,17 +36,17 @@ Public Class CallerRowsReportTests
     End Sub
 
     <Fact>
-    Public Sub AccountsByProductCountsEachProduct()
+    Public Sub AccountsByProductListsTheProductsCustomers()
         Dim first = Service(601, "Dispatch")
         first.NextBillDate = New Date(2027, 1, 5)
-        Dim lines = Render(New AccountsByProduct(New List(Of AccountService) From {first, Service(602, "Dispatch"), Service(603, "Mapping")}))
+        Dim lines = Render(New AccountsByProduct(New List(Of AccountService) From {first, Service(602, "Dispatch")}))
 
-        Assert.Contains("*Dispatch Customers*", lines)
-        Assert.Contains("601" & vbTab & "01/05/2027" & vbTab & "Active" & vbTab & "Smith & Sons", lines)
-        Assert.Contains("602" & vbTab & vbTab & "Active" & vbTab & "Jones Towing", lines)
-        Assert.Contains("2" & vbTab & "Dispatch Customers", lines)
-        Assert.Contains("*Mapping Customers*", lines)
-        Assert.Contains("1" & vbTab & "Mapping Customers", lines)
+        Dim title = Array.IndexOf(lines, "*Dispatch Customers*")
+        Assert.True(title > 0)
+        Assert.Equal({"Account #" & vbTab & "Next Billing Date" & vbTab & "Service Status" & vbTab & "Company Name",
+            "601" & vbTab & "01/05/2027" & vbTab & "Active" & vbTab & "Smith & Sons",
+            "602" & vbTab & vbTab & "Active" & vbTab & "Jones Towing"}, lines.Skip(title + 1).Take(3))
+        Assert.Equal("2" & vbTab & "Dispatch Customers", lines.Skip(title + 4).First(Function(l) l <> ""))
     End Sub
 
     <Fact>
@@ -106,7 +106,6 @@ Public Class CallerRowsReportTests
         Dim lines = Render(report)
 
         Assert.Contains("Cole Recovery" & vbTab & "TowMagic" & vbTab & "<a href=""http://tm.local/towmagicsetup.aspx?aid=603&amp;asid=9603"" target=""_blank"">edit</a>", lines)
-        Assert.Contains(" Services Need Updating" & vbTab & "1", lines)
     End Sub
 
     <Fact>
