@@ -84,6 +84,7 @@ Partial Class AccountsByProduct
         Me.labelsGroup.Bookmark = Nothing
         Me.labelsGroup.GroupFooter = Me.labelsGroupFooter
         Me.labelsGroup.GroupHeader = Me.labelsGroupHeader
+        Me.labelsGroup.Grouping.AddRange(New Telerik.Reporting.Data.Grouping() {New Telerik.Reporting.Data.Grouping("=Fields.DisplayText")})
         Me.displayTextGroupHeader.Height = New Telerik.Reporting.Drawing.Unit(0.22926542162895203R, Telerik.Reporting.Drawing.UnitType.Inch)
         Me.displayTextGroupHeader.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.accountIdCaptionTextBox, Me.nextBillDateCaptionTextBox, Me.serviceStatusCaptionTextBox, Me.TextBox1})
         Me.displayTextGroupHeader.Name = "displayTextGroupHeader"

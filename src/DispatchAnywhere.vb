@@ -120,6 +120,7 @@ Partial Public Class DispatchAnywhere
                             End If
                         Catch ex As Exception
                             daReport.DALevel = "Data Error"
+                            If Not allDaReports.Contains(daReport) Then allDaReports.Add(daReport)
                         End Try
                     End Using
                 Next mysuppCBscId

@@ -389,7 +389,7 @@ Partial Class PayingCustomers
         Me.PageSettings.Margins.Right = New Telerik.Reporting.Drawing.Unit(0.0, Telerik.Reporting.Drawing.UnitType.Inch)
         Me.PageSettings.Margins.Top = New Telerik.Reporting.Drawing.Unit(0.0, Telerik.Reporting.Drawing.UnitType.Inch)
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.Custom
-        Me.PageSettings.PaperSize = New Telerik.Reporting.Drawing.SizeU(New Telerik.Reporting.Drawing.Unit(8.5, Telerik.Reporting.Drawing.UnitType.Inch), New Telerik.Reporting.Drawing.Unit(16.5, Telerik.Reporting.Drawing.UnitType.Inch))
+        Me.PageSettings.PaperSize = New Telerik.Reporting.Drawing.SizeU(New Telerik.Reporting.Drawing.Unit(8.5, Telerik.Reporting.Drawing.UnitType.Inch), New Telerik.Reporting.Drawing.Unit(27.5, Telerik.Reporting.Drawing.UnitType.Inch))
         Me.Style.BackgroundColor = System.Drawing.Color.White
         titleStyle.Selectors.AddRange(New Telerik.Reporting.Drawing.ISelector() {New Telerik.Reporting.Drawing.StyleSelector("Title")})
         titleStyle.Style.Color = System.Drawing.Color.Black

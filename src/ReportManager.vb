@@ -51,7 +51,7 @@ Public Class ReportManager
             End Using
             Return companyName
         Catch ex As Exception
-            Return ex.Message
+            Return String.Empty
         End Try
     End Function
 
@@ -71,7 +71,7 @@ Public Class ReportManager
             End If
             Return companyName
         Catch ex As Exception
-            Return ex.Message
+            Return String.Empty
         End Try
     End Function
 

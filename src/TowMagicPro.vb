@@ -257,7 +257,7 @@ Public Class TowMagicPro
                 Dim intID As Integer = CType(txt.Value, Integer)
                 Using objEntities As New DAAssistantEntities
                     Dim qryServices = From usermc In objEntities.DAAUserMC _
-                                      Where usermc.User_ID = intID AndAlso usermc.User_ID > 6 AndAlso usermc.AccountServiceId.HasValue _
+                                      Where usermc.User_ID = intID AndAlso usermc.BSMC_ID > 6 AndAlso usermc.AccountServiceId.HasValue _
                                       Select usermc.AccountServiceId Distinct
 
                     ' Only distinct non-null service IDs are counted: one is looked up by name,

@@ -39,7 +39,7 @@ Public Class CallerRowsReportTests
     Public Sub AccountsByProductListsTheProductsCustomers()
         Dim first = Service(601, "Dispatch")
         first.NextBillDate = New Date(2027, 1, 5)
-        Dim lines = Render(New AccountsByProduct(New List(Of AccountService) From {first, Service(602, "Dispatch")}))
+        Dim lines = Render(New AccountsByProduct(New List(Of AccountService) From {first, Service(602, "Dispatch"), Service(603, "Mapping")}))
 
         Dim title = Array.IndexOf(lines, "*Dispatch Customers*")
         Assert.True(title > 0)
@@ -47,6 +47,8 @@ Public Class CallerRowsReportTests
             "601" & vbTab & "01/05/2027" & vbTab & "Active" & vbTab & "Smith & Sons",
             "602" & vbTab & vbTab & "Active" & vbTab & "Jones Towing"}, lines.Skip(title + 1).Take(3))
         Assert.Equal("2" & vbTab & "Dispatch Customers", lines.Skip(title + 4).First(Function(l) l <> ""))
+        Assert.Contains("*Mapping Customers*", lines)
+        Assert.Contains("1" & vbTab & "Mapping Customers", lines)
     End Sub
 
     <Fact>

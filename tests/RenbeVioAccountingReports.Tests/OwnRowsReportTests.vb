@@ -52,10 +52,12 @@ Public Class OwnRowsReportTests
 
     <Fact>
     Public Sub DispatchAnywhereMarksACompanyWithoutDatabaseAsDataError()
+        AddCompany(200, "Shared", "rv_da_missing", True)
         AddCompany(600, "Lost", "rv_da_missing", True)
 
         Dim lines = Render(New DispatchAnywhere())
 
+        Assert.Contains(String.Join(vbTab, "", "*Data Error*", "", ""), lines)
         Assert.Contains(String.Join(vbTab, "Lost", "*Data Error*", "*No Service Found*", "600"), lines)
     End Sub
 
@@ -129,7 +131,7 @@ Public Class OwnRowsReportTests
 
         Assert.Contains(String.Join(vbTab, "40", "Acme", "Tow Magic Pro", "TM Monthly"), lines)
         Assert.Single(lines, String.Join(vbTab, "42", "Cole", "Tow Magic Pro", "No Service Found"))
-        Assert.Contains(String.Join(vbTab, "43", "Dane", "Tow Magic", "Multiple Services Found"), lines)
+        Assert.Contains(String.Join(vbTab, "43", "Dane", "Tow Magic", "TM Monthly"), lines)
         Assert.DoesNotContain(lines, Function(l) l.Contains("Beta"))
     End Sub
 

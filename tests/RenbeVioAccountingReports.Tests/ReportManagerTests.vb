@@ -34,13 +34,13 @@ Public Class ReportManagerTests
     End Sub
 
     <Fact>
-    Public Sub CompanyNameLookupThatFailsShowsTheError()
+    Public Sub CompanyNameLookupThatFailsShowsNoName()
         Execute("AccountDBEntities", "RENAME TABLE Accounts TO AccountsAway")
         Try
             Dim lines = Render(New Discounts(New List(Of AccountService) From {Discount(501)}))
 
             Dim company = lines.Single(Function(line) line.Contains(vbTab & "Dispatch" & vbTab)).Split(ControlChars.Tab)(0)
-            Assert.Contains("error", company)
+            Assert.Equal("", company)
         Finally
             Execute("AccountDBEntities", "RENAME TABLE AccountsAway TO Accounts")
         End Try
