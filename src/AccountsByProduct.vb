@@ -17,12 +17,12 @@ Partial Public Class AccountsByProduct
         If (detailSection IsNot Nothing) Then
             ' Items are found by their designer Name strings; renaming either text box makes the
             ' (0) index throw.
-            Dim accountIdNumberValue As Telerik.Reporting.Processing.TextBox = DirectCast(detailSection.ChildElements.Find("accountIdDataTextBox", True)(0), Telerik.Reporting.Processing.TextBox)
-            Dim displayName As Telerik.Reporting.Processing.TextBox = DirectCast(detailSection.ChildElements.Find("txtCompanyName", True)(0), Telerik.Reporting.Processing.TextBox)
-            Dim accountId As Integer = CInt(accountIdNumberValue.Value)
+            Dim accountIdTextBox As Telerik.Reporting.Processing.TextBox = DirectCast(detailSection.ChildElements.Find("accountIdDataTextBox", True)(0), Telerik.Reporting.Processing.TextBox)
+            Dim companyNameTextBox As Telerik.Reporting.Processing.TextBox = DirectCast(detailSection.ChildElements.Find("txtCompanyName", True)(0), Telerik.Reporting.Processing.TextBox)
+            Dim accountId As Integer = CInt(accountIdTextBox.Value)
             ' The designer gives txtCompanyName no value, so this lookup, run for each detail row,
             ' is its only content.
-            displayName.Value = Reports.ReportManager.GetCompanyName(accountId)
+            companyNameTextBox.Value = Reports.ReportManager.GetCompanyName(accountId)
         End If
 
     End Sub

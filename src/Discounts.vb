@@ -13,8 +13,8 @@ Partial Public Class Discounts
     End Sub
 
     Private Sub accountIdDataTextBox_ItemDataBound(sender As Object, e As EventArgs) Handles accountIdDataTextBox.ItemDataBound
-        Dim guTargetTextBox As Telerik.Reporting.Processing.TextBox = TryCast(sender, Telerik.Reporting.Processing.TextBox)
+        Dim textBox As Telerik.Reporting.Processing.TextBox = TryCast(sender, Telerik.Reporting.Processing.TextBox)
         ' Numeric account ids print as the company name; non-numeric values print unchanged.
-        If Not guTargetTextBox Is Nothing AndAlso IsNumeric(guTargetTextBox.Value) Then guTargetTextBox.Value = ReportManager.GetCompanyName(CType(guTargetTextBox.Value, Integer))
+        If Not textBox Is Nothing AndAlso IsNumeric(textBox.Value) Then textBox.Value = ReportManager.GetCompanyName(CType(textBox.Value, Integer))
     End Sub
 End Class
