@@ -68,8 +68,7 @@ Partial Public Class DispatchAnywhere
                 'populating dataset for the report with the call to each company's DB
                 Dim allDaReports = New List(Of DAReport)
                 ' ToList finishes the ID query before the loop queries the same context again.
-                For Each mysuppCBscId In allBsCompIds.ToList
-                    Dim supportCID As Integer = mysuppCBscId
+                For Each supportCID In allBsCompIds.ToList
                     Dim daReport As New DAReport
                     Using myctxDaComp = ReportManager.GetCompanyEntity(supportCID)
                         Dim qryDaSvcInfo = (From compInfo In myctxDaComp.CompanyInfo
@@ -123,7 +122,7 @@ Partial Public Class DispatchAnywhere
                             If Not allDaReports.Contains(daReport) Then allDaReports.Add(daReport)
                         End Try
                     End Using
-                Next mysuppCBscId
+                Next supportCID
                 processingReport.DataSource = allDaReports
             End Using
 
