@@ -19,7 +19,7 @@ Public Partial Class TowMagic
         ' Company, BeaconProds) row.
         Using daa As New DataEntities.DAAssistantEntities
             'get daauser fields for labels
-            Dim [group] = daa.DAAUser _
+            Dim users = daa.DAAUser _
             .Where(Function(user) user.BeaconProds.HasValue AndAlso _
                    (((user.BeaconProds.Value And _towMagicProd) = _towMagicProd) OrElse _
                     ((user.BeaconProds.Value And _towMagicProProd) = _towMagicProProd))) _
@@ -27,8 +27,8 @@ Public Partial Class TowMagic
             .Distinct _
             .ToList
 
-            'assign data source to group
-            Me.DataSource = [group]
+            'assign users as data source
+            Me.DataSource = users
         End Using
 
     End Sub
@@ -91,8 +91,8 @@ Public Partial Class TowMagic
                         Dim _accSvcId As Integer = _accSvcIds.First
 
                         'get towmagic service from the account db
-                        Using _defMC As New DataEntities.AccountDBEntities
-                            Dim _accSvcs = _defMC.AccountServices _
+                        Using _accountDb As New DataEntities.AccountDBEntities
+                            Dim _accSvcs = _accountDb.AccountServices _
                             .Where(Function(accSvc) accSvc.AccountServiceId = _accSvcId) _
                             .Select(Function(accSvc) accSvc.Service.DisplayText)
 
@@ -152,9 +152,9 @@ Public Partial Class TowMagic
                         Dim _accsvcwakamai2 = From log In _daa.DDCallLog _
                             Join userMc In _daa.DAAUserMC _
                             On log.Contractor_ID Equals userMc.Contractor_ID _
-                            And log.BSMC_ID Equals CType(userMc.BSMC_ID, Nullable(Of Integer)) _
+                            And log.BSMC_ID Equals userMc.BSMC_ID _
                             Where userMc.User_ID = _user_id AndAlso _
-                            CType(log.SourceType, Nullable(Of Integer)) > CType(0, Nullable(Of Integer)) _
+                            log.SourceType > 0 _
                             Select log.DDCall_ID
                         If _accsvcwakamai2.Count > 0 Then
                             _use_akamai = True
